@@ -23,7 +23,7 @@ Public Class OrderFormTests
                 Next
             End Sub
         timer.Start()
-        CType(form.Controls.Find(name, True)(0), Button).PerformClick()
+        CType(Find(form, name), Button).PerformClick()
         timer.Dispose()
         Return texts
     End Function

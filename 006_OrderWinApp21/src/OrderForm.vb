@@ -20,7 +20,7 @@ Public Class OrderForm
         Dim objOrder As Order
         objOrder = New Order
 
-        objOrder.No = CStr(100)
+        objOrder.No = "100"
         MsgBox(objOrder.No)
     End Sub
 
@@ -31,8 +31,8 @@ Public Class OrderForm
         ' Two New calls make two independent instances, showing "100 200".
         objOrder2 = New Order
 
-        objOrder1.No = CStr(100)
-        objOrder2.No = CStr(200)
+        objOrder1.No = "100"
+        objOrder2.No = "200"
         MsgBox(objOrder1.No & " " & objOrder2.No)
     End Sub
 
@@ -42,8 +42,8 @@ Public Class OrderForm
         objOrder1 = New Order
         objOrder2 = New Order
 
-        objOrder1.No = CStr(100)
-        objOrder2.No = CStr(200)
+        objOrder1.No = "100"
+        objOrder2.No = "200"
 
         ' Copies only the reference: both variables now point to the first order, so the box shows
         ' "100 100" and the order holding 200 is no longer referenced.

@@ -1,6 +1,6 @@
 Option Strict On
 Option Explicit On 
-Imports system
+Imports System
 ''' <summary>
 ''' A class, so variables hold references and assignment shares one instance.
 ''' </summary>
